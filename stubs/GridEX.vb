@@ -130,10 +130,10 @@ Namespace Janus.Windows.GridEX
         Public ReadOnly Property Table As GridEXTable
         Public ReadOnly Property RowType As RowType
 
-        Friend Sub New(ByVal grid As GridEX, ByVal row As DataRow, ByVal table As GridEXTable, ByVal type As RowType)
+        Friend Sub New(ByVal grid As GridEX, ByVal row As DataRow, ByVal gridTable As GridEXTable, ByVal type As RowType)
             _grid = grid
             DataRow = row
-            Table = table
+            Table = gridTable
             RowType = type
         End Sub
 
