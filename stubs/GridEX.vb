@@ -247,7 +247,6 @@ Namespace Janus.Windows.GridEX
                 Dim parentName As String = _dataSet.Relations(table.RelationName).ParentTable.TableName
                 table.Parent = _tables.First(Function(t) t.Key = parentName)
             Next
-            ApplyLook()
             Rebuild(Nothing)
         End Sub
 
@@ -279,7 +278,9 @@ Namespace Janus.Windows.GridEX
             Rebuild(GetRow())
         End Sub
 
-        Private Sub ApplyLook()
+        ''' <summary>Applies the colours that the designer set, once they are all set.</summary>
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
             BackgroundColor = BackColor
             GridColor = GridLineColor
             DefaultCellStyle.BackColor = RowFormatStyle.BackColor
