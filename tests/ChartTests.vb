@@ -48,7 +48,7 @@ Public Class ChartTests
     End Sub
 
     <Fact>
-    Public Sub PriceStylesSwitchAndRefreshRereadsTheFiles()
+    Public Sub PriceStylesSwitchAndRefreshRereadsTheFilesOrReportsTheirFailure()
         ClickViewChart(Start("/EXEC_FILE1"), "C1")
         Chart().btnCandles.PerformClick()
         Assert.IsType(Of JapaneseCandleStickItem)(Curve(Chart().zgChart.MasterPane.PaneList(0), "ES prices"))
@@ -57,6 +57,10 @@ Public Class ChartTests
         Chart().btnBars.PerformClick()
         Assert.IsType(Of OHLCBarItem)(Curve(Chart().zgChart.MasterPane.PaneList(0), "ES prices"))
         Assert.Equal(1, Curve(Chart().zgChart.MasterPane.PaneList(0), "SMA 5").Points.Count)
+
+        File.Delete(Path.Combine(ResultsDir, "1", "ES.csv"))
+        Chart().btnRefresh.PerformClick()
+        Assert.Equal({"Chart refresh failed. "}, Messages)
     End Sub
 
     <Fact>
