@@ -102,11 +102,7 @@ Namespace Janus.Windows.GridEX
         Friend DisplayMember As String
 
         Public Sub SetDataBinding(ByVal dataSource As Object, ByVal dataMember As String)
-            If TypeOf dataSource Is DataSet Then
-                _table = CType(dataSource, DataSet).Tables(dataMember)
-            Else
-                _table = CType(dataSource, DataTable)
-            End If
+            _table = CType(dataSource, DataTable)
         End Sub
 
         ''' <summary>The text of the drop-down row whose value is this value; the value itself where none is.</summary>
@@ -170,6 +166,9 @@ Namespace Janus.Windows.GridEX
         Private ReadOnly _tables As New List(Of GridEXTable)
         Private ReadOnly _expanded As New HashSet(Of DataRow)
         Private _dataSet As DataSet
+        ' The looks of the caption rows and of the link cells, made with the other colours.
+        Private _headerStyle As DataGridViewCellStyle
+        Private _linkStyle As DataGridViewCellStyle
 
         Public Event LinkClicked(ByVal sender As Object, ByVal e As ColumnActionEventArgs)
 
@@ -290,6 +289,9 @@ Namespace Janus.Windows.GridEX
             RowHeadersVisible = (RowHeaders = InheritableBoolean.True)
             MyBase.BorderStyle = If(BorderStyle = BorderStyle.None, Global.System.Windows.Forms.BorderStyle.None, Global.System.Windows.Forms.BorderStyle.FixedSingle)
             AutoSizeColumnsMode = If(ColumnAutoResize, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
+            _headerStyle = New DataGridViewCellStyle With {.BackColor = HeaderFormatStyle.BackColor, .ForeColor = HeaderFormatStyle.ForeColor}
+            If TableHeaderFormatStyle.FontBold = TriState.True Then _headerStyle.Font = New Font(Font, FontStyle.Bold)
+            _linkStyle = New DataGridViewCellStyle With {.ForeColor = Color.DeepSkyBlue, .Font = New Font(Font, FontStyle.Underline)}
         End Sub
 
         ''' <summary>Lays the rows out anew and makes the row of the given record current again.</summary>
@@ -315,9 +317,7 @@ Namespace Janus.Windows.GridEX
             Dim indent As String = New String(" "c, level * 4)
             Dim header As DataGridViewRow = Rows(Rows.Add(indent))
             header.Tag = New GridEXRow(Me, Nothing, table, RowType.TableHeader)
-            header.DefaultCellStyle.BackColor = HeaderFormatStyle.BackColor
-            header.DefaultCellStyle.ForeColor = HeaderFormatStyle.ForeColor
-            If TableHeaderFormatStyle.FontBold = TriState.True Then header.DefaultCellStyle.Font = New Font(Font, FontStyle.Bold)
+            header.DefaultCellStyle = _headerStyle
             For i As Integer = 0 To table.Columns.Count - 1
                 header.Cells(i + 1).Value = table.Columns(i).Caption
             Next
@@ -332,8 +332,7 @@ Namespace Janus.Windows.GridEX
                     If column.LinkText IsNot Nothing Then
                         cell.Value = column.LinkText
                         cell.Tag = column
-                        cell.Style.ForeColor = Color.DeepSkyBlue
-                        cell.Style.Font = New Font(Font, FontStyle.Underline)
+                        cell.Style = _linkStyle
                     ElseIf column.DropDownIndex >= 0 Then
                         cell.Value = DropDowns(column.DropDownIndex).GetText(record(column.Key))
                     Else
