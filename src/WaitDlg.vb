@@ -44,7 +44,8 @@ Public Class WaitDlg
             Dim done As Boolean
 
             Do Until done
-
+                Application.DoEvents()
+                done = CBool(nCloseForm)
             Loop
         Catch ex As Exception
             Dim myerror As Exception = ex
