@@ -42,9 +42,10 @@ Partial Public Class Backtest_Results
         Try
             If PortfolioExecution IsNot Nothing Then
                 PortfolioExecution.Clear()
+                PortfolioAnalysis.Clear()
             End If
-            ' Only PortfolioExecution is cleared first, so rows read from the file are added to
-            ' whatever the other tables still hold.
+            ' The execution and its analyses are cleared first, so a second load does not add
+            ' their rows twice; the chart tables are cleared below.
             ReadXml(exec_file_path, XmlReadMode.InferSchema)
 
             If PortfolioExecution IsNot Nothing AndAlso PortfolioExecution.Rows.Count > 0 Then
@@ -128,11 +129,11 @@ Partial Public Class Backtest_Results
             Dim chartDeclaration As IEnumerable(Of XElement) = From PortfCharts In AnalysisData.Elements(xr).Elements(xr1) _
                             Where PortfCharts.Elements(xl).Value = nChartId _
                             Select PortfCharts
-            ' Nodes yields the child nodes of every matched chart element, and Last picks the
-            ' final one. ChartFileName is the last column, so it is written as the last child. If
-            ' no chart matches, Last throws InvalidOperationException and the file is not saved.
+            ' The chart's ChartFileName element is replaced, or added as its last child when an
+            ' empty name was left out of the file. If no chart matches, Last throws
+            ' InvalidOperationException and the file is not saved.
             If chartDeclaration.Nodes IsNot Nothing Then
-                chartDeclaration.Nodes.Last.ReplaceWith(<ChartFileName><%= chart_file_name %></ChartFileName>)
+                chartDeclaration.Last.SetElementValue(nouri.GetName("ChartFileName"), chart_file_name)
             End If
             AnalysisData.Save(file_name)
 

@@ -24,6 +24,8 @@ Public Class BacktestResultsTests
 
         Dim loaded As New Backtest_Results
         loaded.LoadExecutionDataFromXML(Path.Combine(saveDir, "execution.xml"), 1, saveDir)
+        ' A second load into the same instance replaces the rows of the first.
+        loaded.LoadExecutionDataFromXML(Path.Combine(saveDir, "execution.xml"), 1, saveDir)
 
         For Each table As String In {"PortfolioExecution", "PortfolioAnalysis", "PortfolioExecutionCharts", "ChartPriceFiles"}
             Assert.Equal(results.Tables(table).Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)), _

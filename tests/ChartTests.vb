@@ -65,16 +65,31 @@ Public Class ChartTests
 
     <Fact>
     Public Sub SaveWritesThePictureAndRecordsItsName()
+        ' A chart list file written from a data set leaves out an empty ChartFileName.
+        Dim listFile As String = Path.Combine(ResultsDir, "1", "charts_11.xml")
+        File.WriteAllText(listFile, File.ReadAllText(listFile).Replace("<ChartFileName />", ""))
         Dim form As frmMain = Start("/EXEC_FILE1")
         ClickViewChart(form, "C2")
 
         Chart().btnSave.PerformClick()
 
         Assert.True(File.Exists(Path.Combine(ResultsDir, "Analysis - 11 - C2.png")))
-        Assert.Contains("<ChartFileName>Analysis - 11 - C2.png</ChartFileName>", File.ReadAllText(Path.Combine(ResultsDir, "1", "charts_11.xml")))
+        Assert.Contains("<TradeFileName>NQ_trades.csv</TradeFileName>", File.ReadAllText(listFile))
+        Assert.Contains("<ChartFileName>Analysis - 11 - C2.png</ChartFileName>", File.ReadAllText(listFile))
         form.btnRefresh.PerformClick()
         Assert.Contains("Analysis - 11 - C2.png", GridTexts(form.grdPortfolio))
         Assert.Empty(Messages)
+    End Sub
+
+    <Fact>
+    Public Sub WaitFormReturnsOnceToldToClose()
+        Dim closeForm As Object = False
+        Dim dlg As New WaitDlg
+        Dim waiting As New Threading.Thread(Sub() dlg.LoadWaitForm(closeForm)) With {.IsBackground = True}
+        waiting.Start()
+
+        closeForm = True
+        Assert.True(waiting.Join(5000))
     End Sub
 
     ''' <summary>Opens the price panel's context menu item and answers the dialog with these texts.</summary>
