@@ -26,7 +26,7 @@ Public Class frmMain
             If args.Count > 0 Then
                 For Each sWorkingArg In args
                     If sWorkingArg.Trim.ToUpper.IndexOf("EXEC_FILE") > 0 Then
-                        _execution_file = sWorkingArg.Replace("/EXEC_FILE", "")
+                        _execution_file = Replace(sWorkingArg, "/EXEC_FILE", "", Compare:=CompareMethod.Text)
                     End If
                 Next
             Else
