@@ -17,7 +17,7 @@ Public Class frmMain
     ''' several match, the last one wins. It stays empty when none match, and errors are shown
     ''' rather than thrown.
     ''' </summary>
-    Private Function StartMain() As String
+    Private Function GetExecutionFileArgument() As String
         Dim args As IList(Of String)
         Dim sWorkingArg As String
 
@@ -35,7 +35,7 @@ Public Class frmMain
         Catch ex As Exception
             System.Windows.MessageBox.Show("Error reading execution id. " & ex.Message, "Trading Charts Viewer", System.Windows.MessageBoxButton.OK, System.Windows.MessageBoxImage.Error)
         End Try
-        StartMain = _execution_file
+        GetExecutionFileArgument = _execution_file
     End Function
 #End Region
 
@@ -92,11 +92,11 @@ Public Class frmMain
 #End Region
 
 #Region "Button Click"
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' CInt throws on an empty or non-numeric argument; the Catch below reports it and
             ' nothing is loaded.
-            _execution_id = CInt(StartMain())
+            _execution_id = CInt(GetExecutionFileArgument())
             LoadExecutionAndAnalysisDataFromFiles()
 
             ' From here on the id reported by the loaded results is used, including by Refresh.
@@ -115,7 +115,7 @@ Public Class frmMain
     ''' <summary>
     ''' Clearing the closed form lets ViewChart create a new one next time.
     ''' </summary>
-    Private Sub form_chart_closing() Handles _chart_form.FormClosed
+    Private Sub _chart_form_FormClosed() Handles _chart_form.FormClosed
         If Not _chart_form Is Nothing Then
             _chart_form.Dispose()
             _chart_form = Nothing
