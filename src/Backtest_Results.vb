@@ -115,25 +115,25 @@ Partial Public Class Backtest_Results
         Try
             ' The root name and the empty namespace match what SaveChartListDSAsXMLFile writes,
             ' because a plain DataSet is named NewDataSet and has no namespace.
-            Dim nouri As XNamespace = XNamespace.Get("")
-            Dim xr As XName = nouri.GetName("NewDataSet")
-            Dim xr1 As XName = nouri.GetName("PortfolioExecutionCharts")
-            Dim xl As XName = nouri.GetName("ChartID")
+            Dim noNamespace As XNamespace = XNamespace.Get("")
+            Dim rootName As XName = noNamespace.GetName("NewDataSet")
+            Dim chartsName As XName = noNamespace.GetName("PortfolioExecutionCharts")
+            Dim chartIdName As XName = noNamespace.GetName("ChartID")
             Dim file_name As String = GetAnalysisRecordXMLFileName(nAnalysisID)
             ' This file is looked up in the results data directory, not in the chart data path
             ' given to LoadExecutionDataFromXML. If the analysis ID is unknown, file_name is
             ' empty, Combine returns the bare directory, and Load throws.
-            Dim analysisXMLFile As String = dspDirectoryMapper.Instance.DatabaseResultsCDataDir
-            file_name = IO.Path.Combine(analysisXMLFile, file_name)
+            Dim resultsDataDir As String = dspDirectoryMapper.Instance.DatabaseResultsCDataDir
+            file_name = IO.Path.Combine(resultsDataDir, file_name)
             Dim AnalysisData As XDocument = XDocument.Load(file_name)
-            Dim chartDeclaration As IEnumerable(Of XElement) = From PortfCharts In AnalysisData.Elements(xr).Elements(xr1) _
-                            Where PortfCharts.Elements(xl).Value = nChartId _
+            Dim matchingCharts As IEnumerable(Of XElement) = From PortfCharts In AnalysisData.Elements(rootName).Elements(chartsName) _
+                            Where PortfCharts.Elements(chartIdName).Value = nChartId _
                             Select PortfCharts
             ' The chart's ChartFileName element is replaced, or added as its last child when an
             ' empty name was left out of the file. If no chart matches, Last throws
             ' InvalidOperationException and the file is not saved.
-            If chartDeclaration.Nodes IsNot Nothing Then
-                chartDeclaration.Last.SetElementValue(nouri.GetName("ChartFileName"), chart_file_name)
+            If matchingCharts.Nodes IsNot Nothing Then
+                matchingCharts.Last.SetElementValue(noNamespace.GetName("ChartFileName"), chart_file_name)
             End If
             AnalysisData.Save(file_name)
 
@@ -315,8 +315,6 @@ Partial Public Class Backtest_Results
     End Property
     '-------------------------------------------------------------------------------------------------------------------------------------
     Public Function GetPortfolioExecutionChartByChartID(ByVal nChartID As String) As PortfolioExecutionChart
-        GetPortfolioExecutionChartByChartID = Nothing
-
         Dim pec As PortfolioExecutionChart = Nothing
         If _PortfolioExecCharts IsNot Nothing AndAlso _PortfolioExecCharts.Count > 0 Then
 
@@ -373,8 +371,6 @@ Partial Public Class Backtest_Results
     End Sub
     '-------------------------------------------------------------------------------------------------------------------------------------
     Public Function GetAnalysisRecordXMLFileName(ByVal nAnalysisID As Integer) As String
-        Dim retVal As String = String.Empty
-
         If PortfolioAnalysis IsNot Nothing AndAlso PortfolioAnalysis.Rows.Count > 0 Then
             Dim rows() As PortfolioAnalysisRow = PortfolioAnalysis.Select("AnalysisID = " & nAnalysisID.ToString)
 
@@ -383,13 +379,11 @@ Partial Public Class Backtest_Results
                 Return rows(0).ChartListFile
             End If
         End If
-        Return retVal
+        Return String.Empty
     End Function
     '-------------------------------------------------------------------------------------------------------------------------------------
     Public Function GetExecutionChartPriceFileBySeriesNum(ByVal pec As PortfolioExecutionChart, _
                                                           ByVal PriceSeriesNum As Integer) As ExecutionChartPriceFiles
-        GetExecutionChartPriceFileBySeriesNum = Nothing
-
         If pec IsNot Nothing AndAlso pec.ExecChartPriceFiles IsNot Nothing AndAlso pec.ExecChartPriceFiles.Count > 0 Then
 
             For Each rcd In pec.ExecChartPriceFiles
