@@ -48,7 +48,6 @@ Public Class WaitDlg
                 done = CBool(nCloseForm)
             Loop
         Catch ex As Exception
-            Dim myerror As Exception = ex
         End Try
 
     End Function
